@@ -21,7 +21,7 @@ Public Class frmTest
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ImNo = 0    'イメージ番号
-        Timer1.Enabled = Not Timer1.Enabled '　タイマー稼働
+        Timer1.Enabled = True '　タイマー稼働
 
     End Sub
 
