@@ -273,8 +273,6 @@ L1:
         If Ans = Correct Then '転がってきた変数と一致判定
             Win = Win + 1
             Dim Per As Double
-            Dim WD As Double
-            WD = Win
             Per = Win + Lost
             Label3.Visible = True 'ラベル3 表示
             Label1.Visible = False
